@@ -121,7 +121,6 @@ Public Class frmSampleRate
     Public Sub FindBiteSize()
         Dim vHour As Integer
         Dim vMin As Integer
-        Dim vSecond As Integer
 
 
         'AverageFlow and AverageDailyFlow must track so changing either
@@ -141,7 +140,7 @@ Public Class frmSampleRate
                         ' 100 per day per Hour gives 4.167.
                         txtAverageFlow.Text = Format(Val(txtAverageDailyFlow.Text) / 24, "########.###")
                     Case "Day"
-                        txtAverageFlow.Text = Format(txtAverageDailyFlow.Text, "#########.###")
+                        txtAverageFlow.Text = Format(Val(txtAverageDailyFlow.Text), "#########.###")
                 End Select
             End If
         ElseIf optFlowBased.Checked = True And optPulses.Checked = False Then
@@ -232,18 +231,17 @@ Public Class frmSampleRate
             ' Change Period between samples into Hours, Minutes, Seconds
             vHour = 0
             vMin = 0
-            vSecond = 0
             ' 864 seconds gives 0 hours, Int(14.4) = 14 minutes and 864 - 840 = 24 seconds, shown
             ' as "00:14:24".
-            If Preset > (60 * 60) Then
+            If Preset >= (60 * 60) Then
                 vHour = Int(Preset / (60 * 60))
                 Preset = Preset - (vHour * 60 * 60)
             End If
-            If Preset > 60 Then
+            If Preset >= 60 Then
                 vMin = Int(Preset / 60)
-                vSecond = Preset - (vMin * 60)
+                Preset = Preset - (vMin * 60)
             End If
-            lblPresetBetweenSamples.Text = Format(vHour, "00:") & Format(vMin, "00:") & Format(vSecond, "00")
+            lblPresetBetweenSamples.Text = Format(vHour, "00:") & Format(vMin, "00:") & Format(Preset, "00")
         Else
             ' Outside time-based control the preset is a count rather than a time.
             If optPulses.Checked = True Then
