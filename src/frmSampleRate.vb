@@ -72,8 +72,8 @@ Public Class frmSampleRate
             lblResistor.Visible = False
             chkSquareRoot.Visible = False
         Else
-            lstRate.Visible = True
-            lblPer.Visible = True
+            lstRate.Visible = optFlowBased.Checked
+            lblPer.Visible = optFlowBased.Checked
         End If
         FindBiteSize()
     End Sub
@@ -92,8 +92,8 @@ Public Class frmSampleRate
             lstRate.Visible = False
             lblPer.Visible = False
         Else
-            lstRate.Visible = True
-            lblPer.Visible = True
+            lstRate.Visible = optFlowBased.Checked
+            lblPer.Visible = optFlowBased.Checked
             chkSquareRoot.Visible = True
         End If
     End Sub
@@ -112,8 +112,8 @@ Public Class frmSampleRate
             lstRate.Visible = False
             lblPer.Visible = False
         Else
-            lstRate.Visible = True
-            lblPer.Visible = True
+            lstRate.Visible = optFlowBased.Checked
+            lblPer.Visible = optFlowBased.Checked
             chkSquareRoot.Visible = True
         End If
     End Sub
