@@ -286,7 +286,7 @@ Public Class frmSampleRate
     End Sub
 
     'UPGRADE_WARNING: Event txtBiteSize.TextChanged may fire when form is initialized.
-    Private Sub txtByteSize_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtBiteSize.TextChanged
+    Private Sub txtBiteSize_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtBiteSize.TextChanged
         FindBiteSize()
     End Sub
 
