@@ -338,21 +338,21 @@ Public Class frmSampleRate
     ''' gives 25.
     ''' </summary>
     Public Sub FindPercentFlow()
-        Dim vFlowFS As Single
-        Dim vPercentFlow As Single
+        Dim vAverageFlow As Single
+        Dim vPercentPerUnit As Single
         Dim vOffset As Single
-        Dim vFlowZero As Single
-        Dim vHighVoltage As Single
-        Dim vLowVoltage As Single = Val(txtScaleLow.Text)
+        Dim vFlowSpan As Single
+        Dim vScaleHigh As Single
+        Dim vScaleLow As Single = Val(txtScaleLow.Text)
 
-        vHighVoltage = Val(txtScaleHigh.Text)
-        vFlowFS = Val(txtAverageFlow.Text)
+        vScaleHigh = Val(txtScaleHigh.Text)
+        vAverageFlow = Val(txtAverageFlow.Text)
         ' Equal low and high give a zero span. Floating division then yields a non-finite value
         ' rather than an error, and the label shows that value.
-        vFlowZero = vHighVoltage - vLowVoltage
-        vPercentFlow = 100 / vFlowZero
-        vOffset = vLowVoltage * vPercentFlow
-        lblPercentFlow.Text = vFlowFS * vPercentFlow - vOffset
+        vFlowSpan = vScaleHigh - vScaleLow
+        vPercentPerUnit = 100 / vFlowSpan
+        vOffset = vScaleLow * vPercentPerUnit
+        lblPercentFlow.Text = vAverageFlow * vPercentPerUnit - vOffset
     End Sub
 
     Private Sub txtAverageDailyFlow_GotFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtAverageDailyFlow.GotFocus
